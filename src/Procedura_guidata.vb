@@ -3,11 +3,138 @@ Partial Public Class Procedura_guidata
 
 #Region "Operazioni pagine"
 
+    Private default_ini As String
+
+    ''' <summary>
+    ''' Sets the INI names and the working paths, lists the serial ports, fills every field from
+    ''' default_ini and shows page 0.
+    ''' </summary>
+    Private Sub Procedura_guidata_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        sezMain = "CONFIG"
+        keyModConfiguration = "ModConfiguration"
+        keyModAddr = "ModAddr"
+        keyModBaud = "ModBaud"
+        keyModParity = "ModParity"
+        KeyFloatingPointType = "FloatingPointType"
+        KeyModelType = "ModelType"
+        KeyRevisionHW = "RevisionHW"
+        KeyInputType1 = "InputType1"
+        KeyCompensation1 = "Compensation1"
+        KeyChannelSpeed1 = "ChannelSpeed1"
+        KeyFilter1 = "Filter1"
+        KeyFailAction1 = "FailAction1"
+        KeyFailVault1 = "FailVault1"
+        KeyOffset1 = "Offset1"
+        KeyInputType2 = "InputType2"
+        KeyCompensation2 = "Compensation2"
+        KeyChannelSpeed2 = "ChannelSpeed2"
+        KeyFilter2 = "Filter2"
+        KeyFailAction2 = "FailAction2"
+        KeyFailVault2 = "FailVault2"
+        KeyOffset2 = "Offset2"
+        KeyInputType3 = "InputType3"
+        KeyCompensation3 = "Compensation3"
+        KeyChannelSpeed3 = "ChannelSpeed3"
+        KeyFilter3 = "Filter3"
+        KeyFailAction3 = "FailAction3"
+        KeyFailVault3 = "FailVault3"
+        KeyOffset3 = "Offset3"
+        KeyInputType4 = "InputType4"
+        KeyCompensation4 = "Compensation4"
+        KeyChannelSpeed4 = "ChannelSpeed4"
+        KeyFilter4 = "Filter4"
+        KeyFailAction4 = "FailAction4"
+        KeyFailVault4 = "FailVault4"
+        KeyOffset4 = "Offset4"
+        KeyInputType5 = "InputType5"
+        KeyCompensation5 = "Compensation5"
+        KeyChannelSpeed5 = "ChannelSpeed5"
+        KeyFilter5 = "Filter5"
+        KeyFailAction5 = "FailAction5"
+        KeyFailVault5 = "FailVault5"
+        KeyOffset5 = "Offset5"
+        KeyInputType6 = "InputType6"
+        KeyCompensation6 = "Compensation6"
+        KeyChannelSpeed6 = "ChannelSpeed6"
+        KeyFilter6 = "Filter6"
+        KeyFailAction6 = "FailAction6"
+        KeyFailVault6 = "FailVault6"
+        KeyOffset6 = "Offset6"
+        KeyInputType7 = "InputType7"
+        KeyCompensation7 = "Compensation7"
+        KeyChannelSpeed7 = "ChannelSpeed7"
+        KeyFilter7 = "Filter7"
+        KeyFailAction7 = "FailAction7"
+        KeyFailVault7 = "FailVault7"
+        KeyOffset7 = "Offset7"
+        KeyInputType8 = "InputType8"
+        KeyCompensation8 = "Compensation8"
+        KeyChannelSpeed8 = "ChannelSpeed8"
+        KeyFilter8 = "Filter8"
+        KeyFailAction8 = "FailAction8"
+        KeyFailVault8 = "FailVault8"
+        KeyOffset8 = "Offset8"
+        KeyOffsetCJ12 = "OffsetCJ12"
+        KeyOffsetCJ34 = "OffsetCJ34"
+        KeyOffsetCJ56 = "OffsetCJ56"
+        KeyOffsetCJ78 = "OffsetCJ78"
+        wkdir = Environment.CurrentDirectory
+        default_ini = Path.Combine(Path.GetDirectoryName(GetType(Procedura_guidata).Assembly.Location), "default.ini")
+        mCom = New Controlli.clsSeriale
+        mRtu = New Controlli.clsModbus
+        tabs = TabControl1.TabPages.Cast(Of TabPage)().ToArray()
+        cmbModbusCom.Items.AddRange(IO.Ports.SerialPort.GetPortNames())
+        If cmbModbusCom.Items.Count > 0 Then cmbModbusCom.SelectedIndex = 0
+        cmbModbusBaud.SelectedIndex = 4
+        cmbModbusParity.SelectedIndex = 0
+        loadCfgDefFromFile()
+        stato = 0
+        nuovaTab()
+        btnIndietro.Enabled = False
+    End Sub
+
+    ''' <summary>Leaves only the page of stato in TabControl1.</summary>
+    Private Sub nuovaTab()
+        TabControl1.TabPages.Clear()
+        TabControl1.TabPages.Add(tabs(stato))
+    End Sub
+
+    Private Sub btnAvanti_Click(sender As Object, e As EventArgs) Handles btnAvanti.Click
+        stato += 1
+        nuovaTab()
+        btnIndietro.Enabled = True
+        btnAvanti.Enabled = stato < tabs.Length - 1
+    End Sub
+
+    Private Sub btnIndietro_Click(sender As Object, e As EventArgs) Handles btnIndietro.Click
+        stato -= 1
+        nuovaTab()
+        btnIndietro.Enabled = stato > 0
+        btnAvanti.Enabled = True
+    End Sub
+
+    ''' <summary>Selects the index that text holds; text that is no index of cmb throws.</summary>
+    Private Sub decodeCmb(cmb As ComboBox, text As String)
+        Dim i As Integer = CInt(text)
+        If i < 0 OrElse i >= cmb.Items.Count Then Throw New ArgumentOutOfRangeException(NameOf(text), text, cmb.Name)
+        cmb.SelectedIndex = i
+    End Sub
+
+    Private Sub visualizzaMsg(msg As String)
+        MessageBox.Show(msg, Text, MessageBoxButtons.OK, MessageBoxIcon.Information)
+    End Sub
+
+    Private Sub visualizzaMsgErrore(msg As String, ex As Exception)
+        If ex IsNot Nothing Then msg &= vbCrLf & ex.Message
+        MessageBox.Show(msg, Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
+    End Sub
+
+
     ''' <summary>
     ''' Loads a saved configuration into the wizard's fields and then moves to page 9 with only the
     ''' Back button enabled. If the dialog is cancelled, nothing changes.
     ''' </summary>
-    Private Sub btnLoadFile_Click(sender As Object, e As EventArgs)
+    Private Sub btnLoadFile_Click(sender As Object, e As EventArgs) Handles btnLoadFile.Click
         Try
             Dim opn As New OpenFileDialog
             opn.CheckFileExists = True
@@ -217,7 +344,7 @@ Partial Public Class Procedura_guidata
     ''' Switches to page 10 and starts Timer4. Next is disabled, so the only way to leave the test
     ''' page with these buttons is Back.
     ''' </summary>
-    Private Sub btnTestCfg_Click(sender As Object, e As EventArgs)
+    Private Sub btnTestCfg_Click(sender As Object, e As EventArgs) Handles btnTestCfg.Click
         stato = 10
         nuovaTab()
         btnAvanti.Enabled = False

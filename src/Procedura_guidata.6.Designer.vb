@@ -1,4 +1,0 @@
-Partial Class Procedura_guidata
-    Inherits System.Windows.Forms.Form
-
-End Class

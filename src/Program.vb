@@ -1,0 +1,5 @@
+Module Program
+    Sub Main()
+        Application.Run(New Procedura_guidata())
+    End Sub
+End Module
