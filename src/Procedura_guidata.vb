@@ -79,7 +79,7 @@ Partial Public Class Procedura_guidata
         KeyOffsetCJ56 = "OffsetCJ56"
         KeyOffsetCJ78 = "OffsetCJ78"
         wkdir = Environment.CurrentDirectory
-        default_ini = Path.Combine(Path.GetDirectoryName(GetType(Procedura_guidata).Assembly.Location), "default.ini")
+        default_ini = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "default.ini")
         mCom = New Controlli.clsSeriale
         mRtu = New Controlli.clsModbus
         tabs = TabControl1.TabPages.Cast(Of TabPage)().ToArray()
