@@ -30,7 +30,7 @@ Partial Public Class Procedura_guidata
 
             If cmbModbusParity.SelectedIndex = 0 Then
                 mParity = Parity.None
-            ElseIf cmbModbusParity.SelectedIndex = 2 Then
+            ElseIf cmbModbusParity.SelectedIndex = 1 Then
                 mParity = Parity.Even
             Else
                 mParity = Parity.Odd
@@ -446,6 +446,18 @@ Partial Public Class Procedura_guidata
         End Try
 
     End Function
+
+    Private Sub Btn_InviaCfg_Click(sender As Object, e As EventArgs) Handles Btn_InviaCfg.Click
+        sendModbus(pBar1)
+    End Sub
+
+    ''' <summary>
+    ''' Sends the configuration to a clone, which then takes the address set in numAddrSendMult.
+    ''' </summary>
+    Private Sub btn_sendClone_Click(sender As Object, e As EventArgs) Handles btn_sendClone.Click
+        NumericUpDownModbusNewAddr.Value = numAddrSendMult.Value
+        sendModbus(pBarMult)
+    End Sub
 
     ''' <summary>
     ''' Rebuilds a Single from two registers, high word first: reply(ind) holds the upper 16 bits
