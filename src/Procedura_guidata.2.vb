@@ -510,7 +510,7 @@ Partial Public Class Procedura_guidata
     ''' Both load buttons stay disabled while the blocking read runs and are re-enabled whatever the
     ''' outcome. stato is set before nuovaTab in both branches.
     ''' </summary>
-    Private Sub btnLoadStrum_Click(sender As Object, e As EventArgs)
+    Private Sub btnLoadStrum_Click(sender As Object, e As EventArgs) Handles btnLoadStrum.Click
         btnLoadFile.Enabled = False
         btnLoadStrum.Enabled = False
         pBar2.Value = 0
