@@ -129,7 +129,6 @@ Partial Public Class Procedura_guidata
         MessageBox.Show(msg, Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
     End Sub
 
-
     ''' <summary>
     ''' Loads a saved configuration into the wizard's fields and then moves to page 9 with only the
     ''' Back button enabled. If the dialog is cancelled, nothing changes.
