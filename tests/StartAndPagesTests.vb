@@ -4,9 +4,8 @@ Public Class StartAndPagesTests
 
     <Fact>
     Sub Start_ShowsPage0WithTheDefaultConfiguration()
-        Dim boxes As List(Of String) = Nothing
         Dim f As EasyZ8TC.Procedura_guidata = Nothing
-        boxes = WithBoxes(Sub() f = OpenForm())
+        Dim boxes = WithBoxes(Sub() f = OpenForm())
         Try
             Assert.Empty(boxes)
             Assert.Same(f.TabPage35, Page(f))
