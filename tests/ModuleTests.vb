@@ -57,6 +57,12 @@ Public Class ModuleTests
         End Try
     End Function
 
+    ''' <summary>The parity the form last opened its port with.</summary>
+    Private Shared Function PortParity(f As EasyZ8TC.Procedura_guidata) As IO.Ports.Parity
+        Dim mCom = GetType(EasyZ8TC.Procedura_guidata).GetField("mCom", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+        Return CType(mCom.GetValue(f), Controlli.clsSeriale).Port.Parity
+    End Function
+
     ''' <summary>Every combo index and number of the form, by field name.</summary>
     Private Shared Function Fields(f As EasyZ8TC.Procedura_guidata) As Dictionary(Of String, Object)
         Dim d As New Dictionary(Of String, Object)
@@ -109,6 +115,7 @@ Public Class ModuleTests
         Dim f = OpenOnPage(6)
         Dim g As EasyZ8TC.Procedura_guidata = Nothing
         Try
+            f.cmbModbusParity.SelectedIndex = 1
             f.NumericUpDownModbusNewAddr.Value = 5
             f.ComboBoxNewParity.SelectedIndex = 2
             f.ComboBoxNewBaud.SelectedIndex = 6
@@ -126,6 +133,7 @@ Public Class ModuleTests
             f.NumericUpDownOffsetCjCh12.Value = 0.75D
             Dim boxes = WithBoxes(Sub() f.Btn_InviaCfg.PerformClick())
             Assert.Contains(EasyZ8TC.My.Resources.SendOk, Assert.Single(boxes))
+            Assert.Equal(IO.Ports.Parity.Even, PortParity(f))
 
             Assert.Equal({5 * 256 + 2, 6 * 256, 1170}, Registers(51, 3))
             Assert.Equal(32768 + 128 + 1, Registers(61, 1)(0))
@@ -138,6 +146,7 @@ Public Class ModuleTests
             Assert.Equal({16192, 0}, offsets.Skip(16).Take(2))
 
             g = OpenOnPage(8)
+            g.cmbModbusParity.SelectedIndex = 1
             WithBoxes(Sub() g.btnLoadStrum.PerformClick())
             Assert.Equal(Fields(f), Fields(g))
         Finally
@@ -152,9 +161,11 @@ Public Class ModuleTests
         Try
             Assert.Same(f.TabPage10, Page(f))
             f.numAddrSendMult.Value = 9
+            f.cmbModbusParity.SelectedIndex = 2
             Dim boxes = WithBoxes(Sub() f.btn_sendClone.PerformClick())
             Assert.Contains(EasyZ8TC.My.Resources.SendOk, Assert.Single(boxes))
             Assert.Equal(9, Registers(51, 1)(0) >> 8)
+            Assert.Equal(IO.Ports.Parity.Odd, PortParity(f))
             Assert.Equal(100, f.pBarMult.Value)
         Finally
             f.Close()
