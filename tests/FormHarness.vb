@@ -3,6 +3,9 @@
 ''' <summary>Opens the wizard as Sub Main does and answers the modal boxes it shows.</summary>
 Module FormHarness
 
+    ''' <summary>The default.ini that the form's Load reads, beside the program.</summary>
+    Friend ReadOnly defaultIni As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "default.ini")
+
     ''' <summary>Creates and shows the form, which runs its Load.</summary>
     Function OpenForm() As EasyZ8TC.Procedura_guidata
         Dim f As New EasyZ8TC.Procedura_guidata()

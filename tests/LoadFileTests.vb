@@ -1,7 +1,5 @@
 Public Class LoadFileTests
 
-    Private ReadOnly defaultIni As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "default.ini")
-
     <Fact>
     Sub LoadFile_WithAGoodFile_FillsTheFieldsAndShowsPage9()
         Dim f As EasyZ8TC.Procedura_guidata = Nothing

@@ -1,7 +1,5 @@
 Public Class StartAndPagesTests
 
-    Private ReadOnly defaultIni As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "default.ini")
-
     <Fact>
     Sub Start_ShowsPage0WithTheDefaultConfiguration()
         Dim f As EasyZ8TC.Procedura_guidata = Nothing
