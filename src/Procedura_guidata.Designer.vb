@@ -237,36 +237,36 @@ Partial Class Procedura_guidata
     Friend WithEvents LinguaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ButtonHome As System.Windows.Forms.Button
     Friend WithEvents ControllaAggiornamentoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents TabPage13 As DratefenTabPage
-    Friend WithEvents TabPage14 As DratefenTabPage
-    Friend WithEvents TabPage15 As DratefenTabPage
-    Friend WithEvents GroupBox17 As DratefenGroupBox
-    Friend WithEvents GroupBox18 As DratefenGroupBox
-    Friend WithEvents TabPage16 As DratefenTabPage
-    Friend WithEvents GroupBox19 As DratefenGroupBox
-    Friend WithEvents TabPage17 As DratefenTabPage
-    Friend WithEvents TrackBar1 As DratefenTrackBar
-    Friend WithEvents TabPage18 As DratefenTabPage
-    Friend WithEvents GroupBox20 As DratefenGroupBox
-    Friend WithEvents GroupBox21 As DratefenGroupBox
-    Friend WithEvents TabPage19 As DratefenTabPage
-    Friend WithEvents GroupBox22 As DratefenGroupBox
-    Friend WithEvents TabPage20 As DratefenTabPage
-    Friend WithEvents GroupBox23 As DratefenGroupBox
-    Friend WithEvents GroupBox24 As DratefenGroupBox
-    Friend WithEvents TrackBar2 As DratefenTrackBar
-    Friend WithEvents TabPage21 As DratefenTabPage
-    Friend WithEvents GroupBox25 As DratefenGroupBox
-    Friend WithEvents GroupBox26 As DratefenGroupBox
-    Friend WithEvents TabPage22 As DratefenTabPage
-    Friend WithEvents GroupBox27 As DratefenGroupBox
-    Friend WithEvents GroupBox28 As DratefenGroupBox
-    Friend WithEvents TabPage23 As DratefenTabPage
-    Friend WithEvents GroupBox29 As DratefenGroupBox
-    Friend WithEvents GroupBox30 As DratefenGroupBox
-    Friend WithEvents GroupBox31 As DratefenGroupBox
-    Friend WithEvents GroupBox32 As DratefenGroupBox
-    Friend WithEvents GroupBox33 As DratefenGroupBox
+    Friend WithEvents TabPage13 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage14 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage15 As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBox17 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox18 As System.Windows.Forms.GroupBox
+    Friend WithEvents TabPage16 As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBox19 As System.Windows.Forms.GroupBox
+    Friend WithEvents TabPage17 As System.Windows.Forms.TabPage
+    Friend WithEvents TrackBar1 As System.Windows.Forms.TrackBar
+    Friend WithEvents TabPage18 As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBox20 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox21 As System.Windows.Forms.GroupBox
+    Friend WithEvents TabPage19 As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBox22 As System.Windows.Forms.GroupBox
+    Friend WithEvents TabPage20 As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBox23 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox24 As System.Windows.Forms.GroupBox
+    Friend WithEvents TrackBar2 As System.Windows.Forms.TrackBar
+    Friend WithEvents TabPage21 As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBox25 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox26 As System.Windows.Forms.GroupBox
+    Friend WithEvents TabPage22 As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBox27 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox28 As System.Windows.Forms.GroupBox
+    Friend WithEvents TabPage23 As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBox29 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox30 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox31 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox32 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox33 As System.Windows.Forms.GroupBox
     Friend WithEvents Timer2 As System.Windows.Forms.Timer
     Friend WithEvents FileToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ExitToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
@@ -278,17 +278,17 @@ Partial Class Procedura_guidata
     Friend WithEvents Label51 As System.Windows.Forms.Label
     Friend WithEvents NumericUpDown19 As System.Windows.Forms.NumericUpDown
     Friend WithEvents Label52 As System.Windows.Forms.Label
-    Friend WithEvents TabPage8 As DratefenTabPage
-    Friend WithEvents TabPage6 As DratefenTabPage
-    Friend WithEvents TabPage5 As DratefenTabPage
-    Friend WithEvents TabPage7 As DratefenTabPage
-    Friend WithEvents DratefenGroupBoxProtocol As DratefenGroupBox
+    Friend WithEvents TabPage8 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage6 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage5 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage7 As System.Windows.Forms.TabPage
+    Friend WithEvents DratefenGroupBoxProtocol As System.Windows.Forms.GroupBox
     Friend WithEvents NumericUpDownModbusNewAddr As NumericUpDown
     Friend WithEvents Label139 As Label
     Friend WithEvents Label138 As Label
     Friend WithEvents ComboBoxNewBaud As ComboBox
     Friend WithEvents Label133 As Label
-    Friend WithEvents TabPage1 As DratefenTabPage
+    Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
     Friend WithEvents cmbModbusCom As ComboBox
     Friend WithEvents Label112 As Label
     Friend WithEvents Label111 As Label
@@ -297,33 +297,33 @@ Partial Class Procedura_guidata
     Friend WithEvents cmbModbusParity As ComboBox
     Friend WithEvents cmbModbusBaud As ComboBox
     Friend WithEvents numModbusAddr As NumericUpDown
-    Friend WithEvents TabPage33 As DratefenTabPage
-    Friend WithEvents gboxTestConf1 As DratefenGroupBox
+    Friend WithEvents TabPage33 As System.Windows.Forms.TabPage
+    Friend WithEvents gboxTestConf1 As System.Windows.Forms.GroupBox
     Friend WithEvents Label113 As Label
-    Friend WithEvents TabPage29 As DratefenTabPage
+    Friend WithEvents TabPage29 As System.Windows.Forms.TabPage
     Friend WithEvents pBar3 As ProgressBar
     Friend WithEvents btnSendStrum As Button
     Friend WithEvents btnChangeCfg As Button
-    Friend WithEvents TabPage28 As DratefenTabPage
+    Friend WithEvents TabPage28 As System.Windows.Forms.TabPage
     Friend WithEvents pBar2 As ProgressBar
     Friend WithEvents btnLoadStrum As Button
     Friend WithEvents btnLoadFile As Button
-    Friend WithEvents TabPage27 As DratefenTabPage
+    Friend WithEvents TabPage27 As System.Windows.Forms.TabPage
     Friend WithEvents btnTestCfg As Button
     Friend WithEvents btnModCfg As Button
     Friend WithEvents btnNuovaCfg As Button
-    Friend WithEvents TabPage26 As DratefenTabPage
+    Friend WithEvents TabPage26 As System.Windows.Forms.TabPage
     Friend WithEvents ButtonTornaMenuCfg As Button
     Friend WithEvents btnSaveCfgFile As Button
-    Friend WithEvents TabPage4 As DratefenTabPage
-    Friend WithEvents TabPage3 As DratefenTabPage
-    Friend WithEvents TabPage2 As DratefenTabPage
-    Friend WithEvents TabPage31 As DratefenTabPage
+    Friend WithEvents TabPage4 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage3 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage2 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage31 As System.Windows.Forms.TabPage
     Friend WithEvents Label107 As Label
     Friend WithEvents Label106 As Label
     Friend WithEvents btnStopRicAut As Button
     Friend WithEvents pBarRicercaAut As ProgressBar
-    Friend WithEvents TabPage30 As DratefenTabPage
+    Friend WithEvents TabPage30 As System.Windows.Forms.TabPage
     Friend WithEvents Label104 As Label
     Friend WithEvents Label103 As Label
     Friend WithEvents Label102 As Label
@@ -331,21 +331,21 @@ Partial Class Procedura_guidata
     Friend WithEvents Label13 As Label
     Friend WithEvents btnOffline As Button
     Friend WithEvents btnRicercaAut As Button
-    Friend WithEvents TabPage35 As DratefenTabPage
+    Friend WithEvents TabPage35 As System.Windows.Forms.TabPage
     Friend WithEvents Label124 As Label
     Friend WithEvents Label123 As Label
-    Friend WithEvents TabControl1 As DratefenTabControl
-    Friend WithEvents DratefenGroupBox18 As DratefenGroupBox
+    Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
+    Friend WithEvents DratefenGroupBox18 As System.Windows.Forms.GroupBox
     Friend WithEvents Label115 As Label
     Friend WithEvents btnRicercaMan As Button
     Friend WithEvents Label116 As Label
-    Friend WithEvents TabPage9 As DratefenTabPage
+    Friend WithEvents TabPage9 As System.Windows.Forms.TabPage
     Friend WithEvents Label89 As Label
     Friend WithEvents ComboBoxNewParity As ComboBox
-    Friend WithEvents GroupBox43 As DratefenGroupBox
+    Friend WithEvents GroupBox43 As System.Windows.Forms.GroupBox
     Friend WithEvents Label148 As Label
     Friend WithEvents cmbMBon As ComboBox
-    Friend WithEvents TabPage10 As DratefenTabPage
+    Friend WithEvents TabPage10 As System.Windows.Forms.TabPage
     Friend WithEvents Label152 As Label
     Friend WithEvents Label166 As Label
     Friend WithEvents Label169 As Label
@@ -358,7 +358,7 @@ Partial Class Procedura_guidata
     Friend WithEvents PictureBox9 As PictureBox
     Friend WithEvents TextBoxGiuntofreddo1 As TextBox
     Friend WithEvents Label2 As Label
-    Friend WithEvents DratefenGroupBox1 As DratefenGroupBox
+    Friend WithEvents DratefenGroupBox1 As System.Windows.Forms.GroupBox
     Friend WithEvents LabelBaud As Label
     Friend WithEvents LabelAddr As Label
     Friend WithEvents picSwitchAddr3 As PictureBox
@@ -381,7 +381,7 @@ Partial Class Procedura_guidata
     Friend WithEvents labelSwitchAddr1 As Label
     Friend WithEvents labelSwitchAddr3 As Label
     Friend WithEvents labelSwitchAddr2 As Label
-    Friend WithEvents DratefenGroupBox4 As DratefenGroupBox
+    Friend WithEvents DratefenGroupBox4 As System.Windows.Forms.GroupBox
     Friend WithEvents PictureBox15 As PictureBox
     Friend WithEvents Label132 As Label
     Friend WithEvents PictureBox16 As PictureBox
@@ -404,56 +404,56 @@ Partial Class Procedura_guidata
     Friend WithEvents Label146 As Label
     Friend WithEvents pBar1 As ProgressBar
     Friend WithEvents Label73 As Label
-    Friend WithEvents DratefenGroupBox8 As DratefenGroupBox
+    Friend WithEvents DratefenGroupBox8 As System.Windows.Forms.GroupBox
     Friend WithEvents ComboBoxTipoFloatingPoint As ComboBox
     Friend WithEvents Label71 As Label
     Friend WithEvents Label87 As Label
     Friend WithEvents PictureBoxOverRangeCanale1 As PictureBox
     Friend WithEvents pBarReading As ProgressBar
-    Friend WithEvents TabPage11 As DratefenTabPage
-    Friend WithEvents TabPage12 As DratefenTabPage
-    Friend WithEvents TabPage24 As DratefenTabPage
-    Friend WithEvents TabPage25 As DratefenTabPage
-    Friend WithEvents TabPage32 As DratefenTabPage
-    Friend WithEvents TabPage34 As DratefenTabPage
-    Friend WithEvents TabPage36 As DratefenTabPage
-    Friend WithEvents TabPage37 As DratefenTabPage
-    Friend WithEvents gboxTestConf8 As DratefenGroupBox
+    Friend WithEvents TabPage11 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage12 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage24 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage25 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage32 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage34 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage36 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage37 As System.Windows.Forms.TabPage
+    Friend WithEvents gboxTestConf8 As System.Windows.Forms.GroupBox
     Friend WithEvents PictureBoxOverRangeCanale8 As PictureBox
     Friend WithEvents Label74 As Label
     Friend WithEvents TextBoxGiuntofreddo8 As TextBox
     Friend WithEvents Label75 As Label
     Friend WithEvents TextBoxMisuraFloat8 As TextBox
     Friend WithEvents Label78 As Label
-    Friend WithEvents gboxTestConf7 As DratefenGroupBox
+    Friend WithEvents gboxTestConf7 As System.Windows.Forms.GroupBox
     Friend WithEvents PictureBoxOverRangeCanale7 As PictureBox
     Friend WithEvents Label80 As Label
     Friend WithEvents TextBoxGiuntofreddo7 As TextBox
     Friend WithEvents Label82 As Label
     Friend WithEvents TextBoxMisuraFloat7 As TextBox
     Friend WithEvents Label90 As Label
-    Friend WithEvents gboxTestConf5 As DratefenGroupBox
+    Friend WithEvents gboxTestConf5 As System.Windows.Forms.GroupBox
     Friend WithEvents PictureBoxOverRangeCanale5 As PictureBox
     Friend WithEvents Label108 As Label
     Friend WithEvents TextBoxGiuntofreddo5 As TextBox
     Friend WithEvents Label117 As Label
     Friend WithEvents TextBoxMisuraFloat5 As TextBox
     Friend WithEvents Label120 As Label
-    Friend WithEvents gboxTestConf4 As DratefenGroupBox
+    Friend WithEvents gboxTestConf4 As System.Windows.Forms.GroupBox
     Friend WithEvents PictureBoxOverRangeCanale4 As PictureBox
     Friend WithEvents Label47 As Label
     Friend WithEvents TextBoxGiuntofreddo4 As TextBox
     Friend WithEvents Label61 As Label
     Friend WithEvents TextBoxMisuraFloat4 As TextBox
     Friend WithEvents Label63 As Label
-    Friend WithEvents gboxTestConf3 As DratefenGroupBox
+    Friend WithEvents gboxTestConf3 As System.Windows.Forms.GroupBox
     Friend WithEvents PictureBoxOverRangeCanale3 As PictureBox
     Friend WithEvents Label68 As Label
     Friend WithEvents TextBoxGiuntofreddo3 As TextBox
     Friend WithEvents Label69 As Label
     Friend WithEvents TextBoxMisuraFloat3 As TextBox
     Friend WithEvents Label72 As Label
-    Friend WithEvents gboxTestConf2 As DratefenGroupBox
+    Friend WithEvents gboxTestConf2 As System.Windows.Forms.GroupBox
     Friend WithEvents PictureBoxOverRangeCanale2 As PictureBox
     Friend WithEvents Label3 As Label
     Friend WithEvents TextBoxGiuntofreddo2 As TextBox
@@ -490,7 +490,7 @@ Partial Class Procedura_guidata
     Friend WithEvents ComboBoxTipo7_mV As ComboBox
     Friend WithEvents ComboBoxTipoMorsetti As ComboBox
     Friend WithEvents Label121 As Label
-    Friend WithEvents DratefenGroupBox9 As DratefenGroupBox
+    Friend WithEvents DratefenGroupBox9 As System.Windows.Forms.GroupBox
     Friend WithEvents ComboBoxVelocitaCanale2 As ComboBox
     Friend WithEvents Label7 As Label
     Friend WithEvents Label8 As Label
@@ -503,7 +503,7 @@ Partial Class Procedura_guidata
     Friend WithEvents Label76 As Label
     Friend WithEvents Label79 As Label
     Friend WithEvents ComboBoxCJ2 As ComboBox
-    Friend WithEvents DratefenGroupBox11 As DratefenGroupBox
+    Friend WithEvents DratefenGroupBox11 As System.Windows.Forms.GroupBox
     Friend WithEvents ComboBoxVelocitaCanale1 As ComboBox
     Friend WithEvents Label84 As Label
     Friend WithEvents Label95 As Label
@@ -517,7 +517,7 @@ Partial Class Procedura_guidata
     Friend WithEvents Label147 As Label
     Friend WithEvents ComboBoxCJ1 As ComboBox
     Friend WithEvents Label157 As Label
-    Friend WithEvents DratefenGroupBox5 As DratefenGroupBox
+    Friend WithEvents DratefenGroupBox5 As System.Windows.Forms.GroupBox
     Friend WithEvents ComboBoxVelocitaCanale4 As ComboBox
     Friend WithEvents Label14 As Label
     Friend WithEvents Label41 As Label
@@ -530,7 +530,7 @@ Partial Class Procedura_guidata
     Friend WithEvents Label64 As Label
     Friend WithEvents Label85 As Label
     Friend WithEvents ComboBoxCJ4 As ComboBox
-    Friend WithEvents DratefenGroupBox10 As DratefenGroupBox
+    Friend WithEvents DratefenGroupBox10 As System.Windows.Forms.GroupBox
     Friend WithEvents ComboBoxVelocitaCanale3 As ComboBox
     Friend WithEvents Label92 As Label
     Friend WithEvents Label96 As Label
@@ -544,7 +544,7 @@ Partial Class Procedura_guidata
     Friend WithEvents Label128 As Label
     Friend WithEvents ComboBoxCJ3 As ComboBox
     Friend WithEvents Label129 As Label
-    Friend WithEvents DratefenGroupBox2 As DratefenGroupBox
+    Friend WithEvents DratefenGroupBox2 As System.Windows.Forms.GroupBox
     Friend WithEvents ComboBoxVelocitaCanale6 As ComboBox
     Friend WithEvents Label9 As Label
     Friend WithEvents Label15 As Label
@@ -557,7 +557,7 @@ Partial Class Procedura_guidata
     Friend WithEvents Label56 As Label
     Friend WithEvents Label58 As Label
     Friend WithEvents ComboBoxCJ6 As ComboBox
-    Friend WithEvents DratefenGroupBox3 As DratefenGroupBox
+    Friend WithEvents DratefenGroupBox3 As System.Windows.Forms.GroupBox
     Friend WithEvents ComboBoxVelocitaCanale5 As ComboBox
     Friend WithEvents Label59 As Label
     Friend WithEvents Label105 As Label
@@ -571,7 +571,7 @@ Partial Class Procedura_guidata
     Friend WithEvents Label149 As Label
     Friend WithEvents ComboBoxCJ5 As ComboBox
     Friend WithEvents Label150 As Label
-    Friend WithEvents DratefenGroupBox6 As DratefenGroupBox
+    Friend WithEvents DratefenGroupBox6 As System.Windows.Forms.GroupBox
     Friend WithEvents ComboBoxVelocitaCanale8 As ComboBox
     Friend WithEvents Label1 As Label
     Friend WithEvents Label43 As Label
@@ -584,7 +584,7 @@ Partial Class Procedura_guidata
     Friend WithEvents Label66 As Label
     Friend WithEvents Label67 As Label
     Friend WithEvents ComboBoxCJ8 As ComboBox
-    Friend WithEvents DratefenGroupBox7 As DratefenGroupBox
+    Friend WithEvents DratefenGroupBox7 As System.Windows.Forms.GroupBox
     Friend WithEvents ComboBoxVelocitaCanale7 As ComboBox
     Friend WithEvents Label86 As Label
     Friend WithEvents Label88 As Label
@@ -614,7 +614,7 @@ Partial Class Procedura_guidata
     Friend WithEvents NumericUpDownOffsetCh3 As NumericUpDown
     Friend WithEvents Label158 As Label
     Friend WithEvents NumericUpDownOffsetCh1 As NumericUpDown
-    Friend WithEvents gboxTestConf6 As DratefenGroupBox
+    Friend WithEvents gboxTestConf6 As System.Windows.Forms.GroupBox
     Friend WithEvents PictureBoxOverRangeCanale6 As PictureBox
     Friend WithEvents Label91 As Label
     Friend WithEvents TextBoxGiuntofreddo6 As TextBox
