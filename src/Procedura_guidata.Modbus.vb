@@ -12,7 +12,6 @@ Partial Public Class Procedura_guidata
     Public Function sendModbus(ByRef pBar1 As ProgressBar, Optional ByVal sh As Boolean = True) As Boolean
         Dim mBaud As String
         Dim mParity As Parity
-        Dim retval As Boolean
 
         Try
             ' Closes a port left open by an earlier run so Serial_Open below starts from a closed
@@ -419,7 +418,6 @@ Partial Public Class Procedura_guidata
             setFloat(reply_rw, 2, NumericUpDownOffsetCjCh34.Value)
             setFloat(reply_rw, 4, NumericUpDownOffsetCjCh56.Value)
             setFloat(reply_rw, 6, NumericUpDownOffsetCjCh78.Value)
-            Dim i As Integer
             replyF = mRtu.Write_Multiple_Register(153, 8, reply_rw)
             If replyF.Length = 0 Then
                 sendModbusError(Nothing, sh)
@@ -466,7 +464,6 @@ Partial Public Class Procedura_guidata
     ''' 0, but a non-empty array shorter than ind + 2 throws.
     ''' </summary>
     Private Function getFloat(ByRef reply() As Integer, ByVal ind As Integer) As Single
-        Dim reply_f As Single
         Dim reply_b(3) As Byte
 
         If reply.Length <> 0 Then
@@ -474,8 +471,7 @@ Partial Public Class Procedura_guidata
             reply_b(0) = reply(ind + 1) Mod 256
             reply_b(3) = reply(ind + 0) \ 256
             reply_b(2) = reply(ind + 0) Mod 256
-            reply_f = System.BitConverter.ToSingle(reply_b, 0)
-            getFloat = reply_f
+            getFloat = System.BitConverter.ToSingle(reply_b, 0)
         Else
             getFloat = 0
         End If
@@ -541,11 +537,7 @@ Partial Public Class Procedura_guidata
     ''' multiply Long, so it cannot overflow Integer.
     ''' </summary>
     Private Function getUnsignedLong(ByRef reply() As Integer, ByVal ind As Integer) As UInt64
-        Dim reply_l As UInt64
-
-        reply_l = reply(ind) * &H10000L + reply(ind + 1)
-        getUnsignedLong = reply_l
-
+        getUnsignedLong = reply(ind) * &H10000L + reply(ind + 1)
     End Function
 
     ''' <summary>
@@ -556,7 +548,6 @@ Partial Public Class Procedura_guidata
     Private Function receiveModbus() As Boolean
         Dim mBaud As String
         Dim mParity As Parity
-        Dim rd As Integer
 
         Try
             If mCom.Serial_isOpen() = True Then
@@ -585,7 +576,6 @@ Partial Public Class Procedura_guidata
             pBar2.Value = 10
             ' This 600 ms replaces the 300 set above and applies to every read below.
             mRtu.Timeout = 600
-            rd = 0
 
             'leggo indirizzo nuovo baud 65467
             ReDim reply(2)

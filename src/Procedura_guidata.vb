@@ -364,10 +364,10 @@ Partial Public Class Procedura_guidata
         ' Example: v = 70000 gives 70000 \ 65536 = 1. If v \ 65536 is more than Integer.MaxValue
         ' (v of 2^47 or more), CInt throws OverflowException. In that case reply is left
         ' untouched, because this write comes first.
-        reply(ind) = CInt((v) \ 65536)
+        reply(ind) = CInt(v \ 65536)
         ' Example: 70000 Mod 65536 = 4464, so reply holds {1, 4464}. The result is always
         ' 0..65535.
-        reply(ind + 1) = CInt((v) Mod 65536)
+        reply(ind + 1) = CInt(v Mod 65536)
     End Sub
 
 #End Region
