@@ -138,7 +138,7 @@ Partial Public Class Procedura_guidata
             Dim opn As New OpenFileDialog
             opn.CheckFileExists = True
             opn.Multiselect = False
-            opn.Title = My.Resources.Resources.SelLoadFile
+            opn.Title = My.Resources.SelLoadFile
             opn.InitialDirectory = wkdir
             opn.Filter = "(*.z8tcsi) | *.z8tcsi"
             ' Every read below uses the path picked here. The field list must stay in step with
@@ -239,7 +239,7 @@ Partial Public Class Procedura_guidata
             End If
         Catch err As Exception
             ' The error is shown and the wizard stays on the current page.
-            visualizzaMsgErrore(My.Resources.Resources.ErrLoadFile, err)
+            visualizzaMsgErrore(My.Resources.ErrLoadFile, err)
         End Try
     End Sub
 
@@ -334,7 +334,7 @@ Partial Public Class Procedura_guidata
         Catch err As Exception
             ' This uses its own message, so a failure here can be told apart from a failure
             ' loading a file the user picked.
-            visualizzaMsgErrore(My.Resources.Resources.ErrLoadFileDef, err)
+            visualizzaMsgErrore(My.Resources.ErrLoadFileDef, err)
         End Try
     End Sub
 
