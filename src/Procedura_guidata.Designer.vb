@@ -84,14 +84,14 @@ Partial Class Procedura_guidata
     Private KeyFailAction6 As String
     Private KeyFailAction7 As String
     Private KeyFailAction8 As String
-    Private KeyFailVault1 As String
-    Private KeyFailVault2 As String
-    Private KeyFailVault3 As String
-    Private KeyFailVault4 As String
-    Private KeyFailVault5 As String
-    Private KeyFailVault6 As String
-    Private KeyFailVault7 As String
-    Private KeyFailVault8 As String
+    Private KeyFailValue1 As String
+    Private KeyFailValue2 As String
+    Private KeyFailValue3 As String
+    Private KeyFailValue4 As String
+    Private KeyFailValue5 As String
+    Private KeyFailValue6 As String
+    Private KeyFailValue7 As String
+    Private KeyFailValue8 As String
     Private KeyFloatingPointType As String
     Private KeyModelType As String
     Private keyModConfiguration As String

@@ -23,56 +23,56 @@ Partial Public Class Procedura_guidata
         KeyChannelSpeed1 = "ChannelSpeed1"
         KeyFilter1 = "Filter1"
         KeyFailAction1 = "FailAction1"
-        KeyFailVault1 = "FailVault1"
+        KeyFailValue1 = "FailValue1"
         KeyOffset1 = "Offset1"
         KeyInputType2 = "InputType2"
         KeyCompensation2 = "Compensation2"
         KeyChannelSpeed2 = "ChannelSpeed2"
         KeyFilter2 = "Filter2"
         KeyFailAction2 = "FailAction2"
-        KeyFailVault2 = "FailVault2"
+        KeyFailValue2 = "FailValue2"
         KeyOffset2 = "Offset2"
         KeyInputType3 = "InputType3"
         KeyCompensation3 = "Compensation3"
         KeyChannelSpeed3 = "ChannelSpeed3"
         KeyFilter3 = "Filter3"
         KeyFailAction3 = "FailAction3"
-        KeyFailVault3 = "FailVault3"
+        KeyFailValue3 = "FailValue3"
         KeyOffset3 = "Offset3"
         KeyInputType4 = "InputType4"
         KeyCompensation4 = "Compensation4"
         KeyChannelSpeed4 = "ChannelSpeed4"
         KeyFilter4 = "Filter4"
         KeyFailAction4 = "FailAction4"
-        KeyFailVault4 = "FailVault4"
+        KeyFailValue4 = "FailValue4"
         KeyOffset4 = "Offset4"
         KeyInputType5 = "InputType5"
         KeyCompensation5 = "Compensation5"
         KeyChannelSpeed5 = "ChannelSpeed5"
         KeyFilter5 = "Filter5"
         KeyFailAction5 = "FailAction5"
-        KeyFailVault5 = "FailVault5"
+        KeyFailValue5 = "FailValue5"
         KeyOffset5 = "Offset5"
         KeyInputType6 = "InputType6"
         KeyCompensation6 = "Compensation6"
         KeyChannelSpeed6 = "ChannelSpeed6"
         KeyFilter6 = "Filter6"
         KeyFailAction6 = "FailAction6"
-        KeyFailVault6 = "FailVault6"
+        KeyFailValue6 = "FailValue6"
         KeyOffset6 = "Offset6"
         KeyInputType7 = "InputType7"
         KeyCompensation7 = "Compensation7"
         KeyChannelSpeed7 = "ChannelSpeed7"
         KeyFilter7 = "Filter7"
         KeyFailAction7 = "FailAction7"
-        KeyFailVault7 = "FailVault7"
+        KeyFailValue7 = "FailValue7"
         KeyOffset7 = "Offset7"
         KeyInputType8 = "InputType8"
         KeyCompensation8 = "Compensation8"
         KeyChannelSpeed8 = "ChannelSpeed8"
         KeyFilter8 = "Filter8"
         KeyFailAction8 = "FailAction8"
-        KeyFailVault8 = "FailVault8"
+        KeyFailValue8 = "FailValue8"
         KeyOffset8 = "Offset8"
         KeyOffsetCJ12 = "OffsetCJ12"
         KeyOffsetCJ34 = "OffsetCJ34"
@@ -200,14 +200,14 @@ Partial Public Class Procedura_guidata
                 decodeCmb(ComboBoxGuasto8, clsINI.INI_LEGGI(path, sezMain, KeyFailAction8, ""))
                 ' Same conversion and range rule as the address field, applied to each of the
                 ' eight channels.
-                NumericUpDownValSicurezza1.Value = clsINI.INI_LEGGI(path, sezMain, KeyFailVault1, "")
-                NumericUpDownValSicurezza2.Value = clsINI.INI_LEGGI(path, sezMain, KeyFailVault2, "")
-                NumericUpDownValSicurezza3.Value = clsINI.INI_LEGGI(path, sezMain, KeyFailVault3, "")
-                NumericUpDownValSicurezza4.Value = clsINI.INI_LEGGI(path, sezMain, KeyFailVault4, "")
-                NumericUpDownValSicurezza5.Value = clsINI.INI_LEGGI(path, sezMain, KeyFailVault5, "")
-                NumericUpDownValSicurezza6.Value = clsINI.INI_LEGGI(path, sezMain, KeyFailVault6, "")
-                NumericUpDownValSicurezza7.Value = clsINI.INI_LEGGI(path, sezMain, KeyFailVault7, "")
-                NumericUpDownValSicurezza8.Value = clsINI.INI_LEGGI(path, sezMain, KeyFailVault8, "")
+                NumericUpDownValSicurezza1.Value = clsINI.INI_LEGGI(path, sezMain, KeyFailValue1, "")
+                NumericUpDownValSicurezza2.Value = clsINI.INI_LEGGI(path, sezMain, KeyFailValue2, "")
+                NumericUpDownValSicurezza3.Value = clsINI.INI_LEGGI(path, sezMain, KeyFailValue3, "")
+                NumericUpDownValSicurezza4.Value = clsINI.INI_LEGGI(path, sezMain, KeyFailValue4, "")
+                NumericUpDownValSicurezza5.Value = clsINI.INI_LEGGI(path, sezMain, KeyFailValue5, "")
+                NumericUpDownValSicurezza6.Value = clsINI.INI_LEGGI(path, sezMain, KeyFailValue6, "")
+                NumericUpDownValSicurezza7.Value = clsINI.INI_LEGGI(path, sezMain, KeyFailValue7, "")
+                NumericUpDownValSicurezza8.Value = clsINI.INI_LEGGI(path, sezMain, KeyFailValue8, "")
 
                 decodeCmb(ComboBoxTipoFloatingPoint, clsINI.INI_LEGGI(path, sezMain, KeyFloatingPointType, ""))
                 decodeCmb(ComboBoxTipoMorsetti, clsINI.INI_LEGGI(path, sezMain, KeyModelType, ""))
@@ -302,14 +302,14 @@ Partial Public Class Procedura_guidata
             decodeCmb(ComboBoxGuasto7, clsINI.INI_LEGGI(path, sezMain, KeyFailAction7, ""))
             decodeCmb(ComboBoxGuasto8, clsINI.INI_LEGGI(path, sezMain, KeyFailAction8, ""))
 
-            NumericUpDownValSicurezza1.Value = clsINI.INI_LEGGI(path, sezMain, KeyFailVault1, "")
-            NumericUpDownValSicurezza2.Value = clsINI.INI_LEGGI(path, sezMain, KeyFailVault2, "")
-            NumericUpDownValSicurezza3.Value = clsINI.INI_LEGGI(path, sezMain, KeyFailVault3, "")
-            NumericUpDownValSicurezza4.Value = clsINI.INI_LEGGI(path, sezMain, KeyFailVault4, "")
-            NumericUpDownValSicurezza5.Value = clsINI.INI_LEGGI(path, sezMain, KeyFailVault5, "")
-            NumericUpDownValSicurezza6.Value = clsINI.INI_LEGGI(path, sezMain, KeyFailVault6, "")
-            NumericUpDownValSicurezza7.Value = clsINI.INI_LEGGI(path, sezMain, KeyFailVault7, "")
-            NumericUpDownValSicurezza8.Value = clsINI.INI_LEGGI(path, sezMain, KeyFailVault8, "")
+            NumericUpDownValSicurezza1.Value = clsINI.INI_LEGGI(path, sezMain, KeyFailValue1, "")
+            NumericUpDownValSicurezza2.Value = clsINI.INI_LEGGI(path, sezMain, KeyFailValue2, "")
+            NumericUpDownValSicurezza3.Value = clsINI.INI_LEGGI(path, sezMain, KeyFailValue3, "")
+            NumericUpDownValSicurezza4.Value = clsINI.INI_LEGGI(path, sezMain, KeyFailValue4, "")
+            NumericUpDownValSicurezza5.Value = clsINI.INI_LEGGI(path, sezMain, KeyFailValue5, "")
+            NumericUpDownValSicurezza6.Value = clsINI.INI_LEGGI(path, sezMain, KeyFailValue6, "")
+            NumericUpDownValSicurezza7.Value = clsINI.INI_LEGGI(path, sezMain, KeyFailValue7, "")
+            NumericUpDownValSicurezza8.Value = clsINI.INI_LEGGI(path, sezMain, KeyFailValue8, "")
 
             decodeCmb(ComboBoxTipoFloatingPoint, clsINI.INI_LEGGI(path, sezMain, KeyFloatingPointType, ""))
 
